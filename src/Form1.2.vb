@@ -354,6 +354,63 @@ Partial Public Class Form1
         SW.WriteLine("exit" & vbNewLine)
     End Sub
 
+    Private Sub Bootimg_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bootimg.CheckedChanged
+        filetype = ("boot")
+        Choose.Enabled = True
+    End Sub
+
+    Private Sub Recoveryimg_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Recoveryimg.CheckedChanged
+        filetype = ("recovery")
+        Choose.Enabled = True
+    End Sub
+
+    Private Sub Systemimg_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Systemimg.CheckedChanged
+        filetype = ("system")
+        Choose.Enabled = True
+    End Sub
+
+    Private Sub Dataimg_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Dataimg.CheckedChanged
+        filetype = ("userdata")
+        Choose.Enabled = True
+    End Sub
+
+    Private Sub Splashimg_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Splashimg.CheckedChanged
+        filetype = ("splash")
+        Choose.Enabled = True
+    End Sub
+
+    Private Sub Choose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Choose.Click
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            file1 = Chr(34) & OpenFileDialog1.FileName & Chr(34)
+            Label1.Text = file1
+            Flash.Enabled = True
+        End If
+    End Sub
+
+    Private Sub erasefb_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles erasefb.CheckedChanged
+        If erasefb.Checked Then
+            erasecmd = "fastboot erase "
+        Else
+            erasecmd = ""
+        End If
+    End Sub
+
+    Private Sub Flash_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Flash.Click
+        Flash.Text = "Flashing..."
+        Textbox1.Text = ""
+        ' filetype names the partition for both commands, so an erase wipes the one then flashed.
+        If erasecmd <> "" Then
+            command3 = erasecmd & filetype
+            SW.WriteLine(command3 & vbNewLine)
+        End If
+        command0 = "fastboot flash " & filetype & " " & file1
+        SW.WriteLine(command0 & vbNewLine)
+    End Sub
+
+    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click
+
+    End Sub
+
     Private Sub Choose3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Choose3.Click
         If OpenFileDialog3.ShowDialog() = DialogResult.OK Then
             file3 = Chr(34) & OpenFileDialog3.FileName & Chr(34)
@@ -394,7 +451,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub mtdinfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mtdinfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mtdinfo.Click
         SW.WriteLine("adb shell " & Chr(34) & "cat /proc/mtd" & Chr(34) & vbNewLine)
     End Sub
 
@@ -435,6 +492,41 @@ Partial Public Class Form1
         End If
     End Sub
 
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' The console runs in tools, where the commands find adb, fastboot and the files they
+        ' name.
+        P.StartInfo.FileName = "cmd"
+        P.StartInfo.WorkingDirectory = "tools"
+        P.StartInfo.UseShellExecute = False
+        P.StartInfo.CreateNoWindow = True
+        P.StartInfo.RedirectStandardInput = True
+        P.StartInfo.RedirectStandardOutput = True
+        P.StartInfo.RedirectStandardError = True
+        AddHandler P.OutputDataReceived, AddressOf Console_DataReceived
+        AddHandler P.ErrorDataReceived, AddressOf Console_DataReceived
+        P.Start()
+        SW = P.StandardInput
+        SW.AutoFlush = True
+        P.BeginOutputReadLine()
+        P.BeginErrorReadLine()
+    End Sub
+
+    ''' <summary>
+    ''' Each line the console prints goes to Textbox1 on the UI thread, where TextChanged reads it.
+    ''' </summary>
+    Private Sub Console_DataReceived(ByVal sender As Object, ByVal e As DataReceivedEventArgs)
+        If e.Data IsNot Nothing Then
+            Textbox1.BeginInvoke(Sub() Textbox1.AppendText(e.Data & vbNewLine))
+        End If
+    End Sub
+
+    Private Sub Textbox1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Textbox1.KeyDown
+        ' While the shell is open, Enter hands it the line typed last.
+        If e.KeyCode = Keys.Enter AndAlso adbshellstart.Text = ("Stop Shell") Then
+            SW.WriteLine(Textbox1.Lines.LastOrDefault() & vbNewLine)
+        End If
+    End Sub
+
     Private Sub InstallFlashimg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InstallFlashimg.Click
         ' Flash2 stays disabled until a new image is picked with Choose2.
         Flash2.Enabled = False
@@ -444,6 +536,7 @@ Partial Public Class Form1
         SW.WriteLine("adb shell" & vbNewLine)
         SW.WriteLine("su" & vbNewLine)
         SW.WriteLine("chmod 755 /system/bin/flash_image" & vbNewLine)
+        SW.WriteLine("exit" & vbNewLine)
         SW.WriteLine("exit" & vbNewLine)
     End Sub
 
@@ -607,7 +700,7 @@ Partial Public Class Form1
 
         ' Saved under tools, while the console commands below name the file without a folder. This
         ' relies on the console running in the tools directory.
-        imgTemp.Save("tools\Custom.bmp", System.Drawing.Imaging.ImageFormat.Bmp)
+        imgTemp.Save("tools/Custom.bmp", System.Drawing.Imaging.ImageFormat.Bmp)
         ' The HD entries (indexes 6 and 7) always go through ffmpeg, whatever converter is chosen.
         If BoxffORnb.SelectedIndex = 1 Or ResBox.SelectedIndex = 6 Or ResBox.SelectedIndex = 7 Then
 
@@ -619,7 +712,7 @@ Partial Public Class Form1
                 TextBox2.Text = (TextBox2.Text & "Starting ffmpeg..." & vbNewLine)
                 ' rgb565 raw output is 2 bytes per pixel, with no header. For example, 720x1280
                 ' gives 1,843,200 bytes.
-                SW.WriteLine("ffmpeg -y -i Custom.bmp -f rawvideo -pix_fmt rgb565 custom_splash.img")
+                SW.WriteLine("ffmpeg -y -i Custom.bmp -f rawvideo -pix_fmt rgb565 Custom_splash.img")
 
                 SW.WriteLine("del Custom.bmp")
 
@@ -683,7 +776,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub OpenBuildProp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenBuildProp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenBuildProp.Click
         OpenBuildProp.Text = ("Importing...")
         RichTextBox1.Text = ("")
         If BuildImportBox.SelectedIndex = 0 Then
@@ -701,7 +794,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Textbox1.Text = ("")
         If Dir("tools\build.prop") <> "" Then
             Dim SR As New StreamReader("tools\build.prop")
@@ -733,11 +826,11 @@ Partial Public Class Form1
         SW.WriteLine("adb shell su -c " & Chr(34) & "chmod 777 /system/build.prop" & Chr(34) & vbNewLine)
     End Sub
 
-    Private Sub RebootBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RebootBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RebootBtn.Click
         SW.WriteLine("adb reboot" & vbNewLine)
     End Sub
 
-    Private Sub AdbBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AdbBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AdbBackup.Click
         MessageBox.Show("This is for Android 4.0+ Devices only.As you start it,your device will prompt you to allow system backup,choose Backup my data." & vbNewLine & vbNewLine & "There seems to be a bug in which backup and restore operations will fail unless a desktop backup password is set under Developer Options. It will not work with a blank password.")
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
             abfile = Chr(34) & SaveFileDialog1.FileName & Chr(34)
@@ -759,7 +852,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub BrowseAdbBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BrowseAdbBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseAdbBackup.Click
         If OpenFileDialog7.ShowDialog = DialogResult.OK Then
             abfile = Chr(34) & OpenFileDialog7.FileName & Chr(34)
             AdbFilename.Text = abfile
@@ -767,12 +860,12 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub AdbRestore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AdbRestore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AdbRestore.Click
         SW.WriteLine("adb restore " & abfile)
     End Sub
 
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         TextBox3.Text = ("Pushing Romdump...") & vbNewLine
         SW.WriteLine("adb shell su -c " & Chr(34) & "busybox mount -o remount,rw /system" & Chr(34) & vbNewLine)
         SW.WriteLine("adb remount" & vbNewLine)

@@ -6,7 +6,7 @@ Partial Public Class Form1
 
     Private savedText As String
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         MessageBox.Show("Process is long and will take some minutes.Have Patience.")
         ProgressBarDump.Visible = True
         ProgressBarDump.Value = 10
@@ -18,7 +18,7 @@ Partial Public Class Form1
         SW.WriteLine("adb shell su -c ""/system/bin/romdump""" & vbCrLf)
 
     End Sub
-    Private Sub DDDump_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DDDump_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DDDump.Click
         MessageBox.Show("This is for testing purposes only!" & vbCrLf & "The log will be on main page(aio flasher) -console output." & vbCrLf & "If it fails or hangs for some reason,please restart the application.") 'warning
         Dim ddpath As String
         Dim outfilename As String
@@ -72,7 +72,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Nandroid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Nandroid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Nandroid.Click
         ProgressBarDump.Visible = True
         ProgressBarDump.Value = 10
         Textbox1.Text = ""
@@ -92,7 +92,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' This handler only installs mkyaffs2image; it runs nothing.
     ''' </summary>
-    Private Sub Yaffs2img_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Yaffs2img_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Yaffs2img.Click
         Textbox1.Text = ""
         dumplogging = "True"
         TextBox4.Text = "Installing Yaffs2Img Binary... Please wait....."
@@ -102,16 +102,16 @@ Partial Public Class Form1
         SW.WriteLine("adb shell su -c ""chmod 755 /system/bin/mkyaffs2image""" & vbCrLf)
     End Sub
 
-    Private Sub ButtonhelpNAn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonhelpNAn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonhelpNAn.Click
         MessageBox.Show("This Will make a full CWM compatible Nandroid Backup of your Android Device." & vbCrLf & "The backup will be stored in /sdcard/clockworkmod/backup/" & vbCrLf & "->If you don't have a Cyanogenmod ROM,then you need to install 'Yaffs2img' binary,You can install it by clicking 'Install Yaffs2img' button.")
     End Sub
 
-    Private Sub screenshot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub screenshot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles screenshot.Click
         If Dir$("tools\ffmpeg.exe") <> "" Then
             SW.WriteLine("adb pull /dev/graphics/fb0" & vbCrLf)
             ' The raw framebuffer is decoded as 480x800 rgb32, which is 480*800*4 = 1,536,000
             ' bytes per frame. A screen of another size or format gives a scrambled picture.
-            SW.WriteLine("ffmpeg -vframes 1 -f rawvideo -pix_fmt rgb32 -s 480x800 -i fb0 fb0.png" & vbCrLf)
+            SW.WriteLine("ffmpeg -y -vframes 1 -f rawvideo -pix_fmt rgb32 -s 480x800 -i fb0 fb0.png" & vbCrLf)
             loadingscreen.Show()
 
         Else

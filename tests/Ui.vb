@@ -1,13 +1,31 @@
 Imports System.Collections.Concurrent
+Imports System.IO
 Imports System.Threading
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-''' <summary>One thread for the forms, as the program has, that runs each test's body in turn.</summary>
+''' <summary>
+''' One thread for the forms, as the program has, that runs each test's body in turn; a working
+''' folder whose tools/ holds stubs/tools, with stubs/ on PATH and AIO_PHONE naming the phone.
+''' </summary>
 Public Module Ui
     Private ReadOnly Work As New BlockingCollection(Of Action)
+    Public ReadOnly Root As String
+    Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "aio-tests-" & Process.GetCurrentProcess().Id)
+    Public ReadOnly PhoneFolder As String = Path.Combine(Folder, "phone")
+    Private ReadOnly Answers As New Queue(Of String)
+    Private Presser As System.Windows.Forms.Timer
 
     Sub New()
+        Root = AppDomain.CurrentDomain.BaseDirectory
+        Do Until Directory.Exists(Path.Combine(Root, "stubs"))
+            Root = Path.GetDirectoryName(Root.TrimEnd("/"c))
+        Loop
+        Directory.CreateDirectory(Folder)
+        Sh("cp -r ""$0/stubs/tools"" . && ln -s ""$(command -v ffmpeg)"" tools/ffmpeg.exe", Root)
+        Environment.SetEnvironmentVariable("AIO_PHONE", PhoneFolder)
+        Environment.SetEnvironmentVariable("PATH", Folder & ":" & Path.Combine(Root, "stubs") & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Environment.CurrentDirectory = Folder
         Dim t As New Thread(Sub()
                                 For Each a In Work.GetConsumingEnumerable()
                                     a()
@@ -18,11 +36,27 @@ Public Module Ui
         t.Start()
     End Sub
 
+    ''' <summary>Runs a shell command in the working folder, with one argument.</summary>
+    Function Sh(command As String, Optional arg As String = "") As String
+        Dim si As New ProcessStartInfo("bash", "-c '" & command.Replace("'", "'\''") & "' """ & arg & """") With {
+            .UseShellExecute = False, .RedirectStandardOutput = True, .WorkingDirectory = Folder}
+        Using p = Process.Start(si)
+            Dim out = p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            Return out
+        End Using
+    End Function
+
+    ''' <summary>Runs body on the forms' thread, with a new phone and Form1 shown.</summary>
     Sub Run(body As Action)
         Dim failure As Exception = Nothing
         Dim done As New ManualResetEventSlim()
         Work.Add(Sub()
                      Try
+                         Sh("""$0/stubs/makephone"" phone", Root)
+                         Form.Show()
+                         Answers.Clear()
+                         Form.Textbox1.Text = ""
                          body()
                      Catch ex As Exception
                          failure = ex
@@ -30,6 +64,82 @@ Public Module Ui
                      done.Set()
                  End Sub)
         done.Wait()
-        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+        If failure IsNot Nothing Then Throw New Exception(failure.ToString())
     End Sub
+
+    ReadOnly Property Form As Android_AIO_Flasher.Form1
+        Get
+            Return Android_AIO_Flasher.My.MyProject.Forms.Form1
+        End Get
+    End Property
+
+    Function Phone(p As String) As String
+        Return Path.Combine(PhoneFolder, p.TrimStart("/"c))
+    End Function
+
+    ''' <summary>Waits, with the forms running, until cond holds; fails after the time-out.</summary>
+    Sub WaitFor(cond As Func(Of Boolean), what As String, Optional seconds As Integer = 20)
+        Dim until = DateTime.Now.AddSeconds(seconds)
+        Do Until cond()
+            If DateTime.Now > until Then Throw New Exception("timed out waiting for " & what & "; console: " & Form.Textbox1.Text)
+            Application.DoEvents()
+            Thread.Sleep(20)
+        Loop
+    End Sub
+
+    ''' <summary>Lets the forms run for a while, for what must not happen.</summary>
+    Sub Idle(seconds As Double)
+        Dim until = DateTime.Now.AddSeconds(seconds)
+        Do While DateTime.Now < until
+            Application.DoEvents()
+            Thread.Sleep(20)
+        Loop
+    End Sub
+
+    ''' <summary>Clicks c; each modal box that opens then is answered with the next button named.</summary>
+    Sub Click(c As Control, ParamArray buttons() As String)
+        For Each b In buttons
+            Answers.Enqueue(b)
+        Next
+        If Presser Is Nothing Then
+            Presser = New System.Windows.Forms.Timer With {.Interval = 100}
+            AddHandler Presser.Tick, AddressOf Press
+            Presser.Start()
+        End If
+        If TypeOf c Is Button Then
+            DirectCast(c, Button).PerformClick()
+        Else
+            c.GetType().GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New LinkLabelLinkClickedEventArgs(DirectCast(c, LinkLabel).Links(0))})
+        End If
+    End Sub
+
+    ''' <summary>The answers not yet given, for a box that should have opened.</summary>
+    ReadOnly Property Unanswered As Integer
+        Get
+            Return Answers.Count
+        End Get
+    End Property
+
+    Private Sub Press(sender As Object, e As EventArgs)
+        If Answers.Count = 0 Then Return
+        For Each f As Form In Application.OpenForms
+            If f Is Form OrElse Not f.Visible Then Continue For
+            For Each b In Buttons(f)
+                If b.Text.Replace("&", "") = Answers.Peek() Then
+                    Answers.Dequeue()
+                    b.PerformClick()
+                    Return
+                End If
+            Next
+        Next
+    End Sub
+
+    Private Iterator Function Buttons(c As Control) As IEnumerable(Of Button)
+        For Each child As Control In c.Controls
+            If TypeOf child Is Button Then Yield DirectCast(child, Button)
+            For Each b In Buttons(child)
+                Yield b
+            Next
+        Next
+    End Function
 End Module
