@@ -111,7 +111,7 @@ Partial Public Class Form1
             SW.WriteLine("adb pull /dev/graphics/fb0" & vbCrLf)
             ' The raw framebuffer is decoded as 480x800 rgb32, which is 480*800*4 = 1,536,000
             ' bytes per frame. A screen of another size or format gives a scrambled picture.
-            SW.WriteLine("ffmpeg -y -vframes 1 -f rawvideo -pix_fmt rgb32 -s 480x800 -i fb0 fb0.png" & vbCrLf)
+            SW.WriteLine("ffmpeg -y -f rawvideo -pix_fmt rgb32 -s 480x800 -i fb0 -vframes 1 fb0.png" & vbCrLf)
             loadingscreen.Show()
 
         Else

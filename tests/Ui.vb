@@ -14,6 +14,8 @@ Public Module Ui
     Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "aio-tests-" & Process.GetCurrentProcess().Id)
     Public ReadOnly PhoneFolder As String = Path.Combine(Folder, "phone")
     Private ReadOnly Answers As New Queue(Of String)
+    ''' <summary>The captions of the boxes answered, in turn.</summary>
+    Public ReadOnly Answered As New List(Of String)
     Private Presser As System.Windows.Forms.Timer
 
     Sub New()
@@ -24,7 +26,7 @@ Public Module Ui
         Directory.CreateDirectory(Folder)
         Sh("cp -r ""$0/stubs/tools"" . && ln -s ""$(command -v ffmpeg)"" tools/ffmpeg.exe", Root)
         Environment.SetEnvironmentVariable("AIO_PHONE", PhoneFolder)
-        Environment.SetEnvironmentVariable("PATH", Folder & ":" & Path.Combine(Root, "stubs") & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Environment.SetEnvironmentVariable("PATH", Path.Combine(Root, "stubs") & ":" & Environment.GetEnvironmentVariable("PATH"))
         Environment.CurrentDirectory = Folder
         Dim t As New Thread(Sub()
                                 For Each a In Work.GetConsumingEnumerable()
@@ -56,6 +58,7 @@ Public Module Ui
                          Sh("""$0/stubs/makephone"" phone", Root)
                          Form.Show()
                          Answers.Clear()
+                         Answered.Clear()
                          Form.Textbox1.Text = ""
                          body()
                      Catch ex As Exception
@@ -65,6 +68,16 @@ Public Module Ui
                  End Sub)
         done.Wait()
         If failure IsNot Nothing Then Throw New Exception(failure.ToString())
+    End Sub
+
+    ''' <summary>Closes Form1, as a user restarts the program; the next Form1 starts a new console.</summary>
+    Sub Restart()
+        Form.Close()
+    End Sub
+
+    ''' <summary>Waits until every box named to Click has been answered.</summary>
+    Sub WaitAnswered()
+        WaitFor(Function() Answers.Count = 0, "a box to answer")
     End Sub
 
     ReadOnly Property Form As Android_AIO_Flasher.Form1
@@ -81,7 +94,7 @@ Public Module Ui
     Sub WaitFor(cond As Func(Of Boolean), what As String, Optional seconds As Integer = 20)
         Dim until = DateTime.Now.AddSeconds(seconds)
         Do Until cond()
-            If DateTime.Now > until Then Throw New Exception("timed out waiting for " & what & "; console: " & Form.Textbox1.Text)
+            If DateTime.Now > until Then Throw New Exception("timed out waiting for " & what & "; boxes answered: " & String.Join("|", Answered) & "; console: " & Form.Textbox1.Text)
             Application.DoEvents()
             Thread.Sleep(20)
         Loop
@@ -97,7 +110,7 @@ Public Module Ui
     End Sub
 
     ''' <summary>Clicks c; each modal box that opens then is answered with the next button named.</summary>
-    Sub Click(c As Control, ParamArray buttons() As String)
+    Sub Click(c As Button, ParamArray buttons() As String)
         For Each b In buttons
             Answers.Enqueue(b)
         Next
@@ -106,19 +119,14 @@ Public Module Ui
             AddHandler Presser.Tick, AddressOf Press
             Presser.Start()
         End If
-        If TypeOf c Is Button Then
-            DirectCast(c, Button).PerformClick()
-        Else
-            c.GetType().GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New LinkLabelLinkClickedEventArgs(DirectCast(c, LinkLabel).Links(0))})
-        End If
+        ' As a user does, the tab that holds c is brought up first: a hidden button takes no click.
+        Dim tab = c.Parent
+        Do Until TypeOf tab Is TabPage
+            tab = tab.Parent
+        Loop
+        Form.TabControl1.SelectedTab = DirectCast(tab, TabPage)
+        c.PerformClick()
     End Sub
-
-    ''' <summary>The answers not yet given, for a box that should have opened.</summary>
-    ReadOnly Property Unanswered As Integer
-        Get
-            Return Answers.Count
-        End Get
-    End Property
 
     Private Sub Press(sender As Object, e As EventArgs)
         If Answers.Count = 0 Then Return
@@ -127,6 +135,7 @@ Public Module Ui
             For Each b In Buttons(f)
                 If b.Text.Replace("&", "") = Answers.Peek() Then
                     Answers.Dequeue()
+                    Answered.Add(f.Text)
                     b.PerformClick()
                     Return
                 End If
