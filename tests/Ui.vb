@@ -129,9 +129,17 @@ Public Module Ui
     End Sub
 
     Private Sub Press(sender As Object, e As EventArgs)
-        If Answers.Count = 0 Then Return
-        For Each f As Form In Application.OpenForms
+        ' The box opened last is the one that takes input.
+        For Each f In Application.OpenForms.Cast(Of Form).Reverse()
             If f Is Form OrElse Not f.Visible Then Continue For
+            If Answers.Count = 0 Then
+                ' A box that no test expected is closed, so that the test fails on it and does not hang.
+                If f.Modal Then
+                    Answered.Add("unexpected: " & f.Text)
+                    f.Close()
+                End If
+                Return
+            End If
             For Each b In Buttons(f)
                 If b.Text.Replace("&", "") = Answers.Peek() Then
                     Answers.Dequeue()
