@@ -2,12 +2,6 @@ Imports System.IO
 
 ''' <summary>One test a job of Form1, each through its buttons, console and stand-in phone.</summary>
 Public Class JobTests
-    Private Shared Function Image(name As String) As String
-        Dim p = Path.Combine(Folder, name)
-        File.WriteAllBytes(p, Enumerable.Range(0, 3000).Select(Function(i) CByte(i Mod 251)).ToArray())
-        Return p
-    End Function
-
     <Fact>
     Sub Fastboot_flasher_erases_then_flashes_the_chosen_partition()
         Run(Sub()
@@ -149,13 +143,6 @@ Public Class JobTests
             End Sub)
     End Sub
 
-    Private Shared Sub ChoosePicture()
-        Dim bmp = Path.Combine(Folder, "pic.bmp")
-        Sh("ffmpeg -loglevel error -y -f lavfi -i testsrc=size=100x150 -frames:v 1 pic.bmp < /dev/null")
-        Form.OpenFileDialog5.FileName = bmp
-        Click(Form.ChooseBMP, "Open")
-    End Sub
-
     <Fact>
     Sub Splash_convert_writes_custom_splash_img()
         Run(Sub()
@@ -246,14 +233,9 @@ Public Class JobTests
     <Fact>
     Sub Adb_backup_then_restore_brings_the_app_data_back()
         Run(Sub()
-                Dim ab = Path.Combine(Folder, "phone" & DateTime.Now.Ticks & ".ab")
-                Form.ApknoApk.SelectedIndex = 0
-                Form.IncSystem.Checked = False
-                Form.SaveFileDialog1.FileName = ab
-                Click(Form.AdbBackup, "OK", "Save")
-                WaitFor(Function() File.Exists(ab), "the backup")
+                Dim ab = Path.Combine(Folder, "data" & DateTime.Now.Ticks & ".ab")
+                Assert.DoesNotContain("app/", Backup(ab, 0, False, "notes.xml"))
                 Dim notes = Phone("/data/data/com.example.notes/shared_prefs/notes.xml")
-                WaitFor(Function() Sh("tar -tf ""$0""", ab).Contains("notes.xml"), "the archive")
                 File.Delete(notes)
                 Form.OpenFileDialog7.FileName = ab
                 Click(Form.BrowseAdbBackup, "Open")

@@ -2,12 +2,6 @@ Imports System.IO
 
 ''' <summary>The console rules, the choices and the checks on a user's slip that the jobs rest on.</summary>
 Public Class RuleTests
-    Private Shared Function Image(name As String) As String
-        Dim p = Path.Combine(Folder, name)
-        File.WriteAllBytes(p, Enumerable.Range(0, 2000).Select(Function(i) CByte(i Mod 13)).ToArray())
-        Return p
-    End Function
-
     Private Shared Sub ChooseAnimation()
         Form.OpenFileDialog3.FileName = Image("anim.zip")
         Click(Form.Choose3, "Open")
@@ -97,9 +91,7 @@ Public Class RuleTests
     Sub Splash_convert_with_ffmpeg_writes_rgb565_at_the_chosen_size()
         Run(Sub()
                 File.Delete("tools/Custom_splash.img")
-                Sh("ffmpeg -loglevel error -y -f lavfi -i testsrc=size=100x150 -frames:v 1 pic.bmp < /dev/null")
-                Form.OpenFileDialog5.FileName = Path.Combine(Folder, "pic.bmp")
-                Click(Form.ChooseBMP, "Open")
+                ChoosePicture()
                 Form.ResBox.SelectedIndex = 1
                 Form.BoxffORnb.SelectedIndex = 1
                 Click(Form.ConvertBMP)
@@ -139,12 +131,7 @@ Public Class RuleTests
     Sub Adb_backup_with_apk_and_system_holds_both()
         Run(Sub()
                 Dim ab = Path.Combine(Folder, "full" & DateTime.Now.Ticks & ".ab")
-                Form.ApknoApk.SelectedIndex = 1
-                Form.IncSystem.Checked = True
-                Form.SaveFileDialog1.FileName = ab
-                Click(Form.AdbBackup, "OK", "Save")
-                WaitFor(Function() File.Exists(ab) AndAlso Sh("tar -tf ""$0""", ab).Contains("Superuser.apk"), "the backup")
-                Assert.Contains("data/app/com.example.notes.apk", Sh("tar -tf ""$0""", ab))
+                Assert.Contains("data/app/com.example.notes.apk", Backup(ab, 1, True, "system/app/Superuser.apk"))
             End Sub)
     End Sub
 

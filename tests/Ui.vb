@@ -70,6 +70,30 @@ Public Module Ui
         If failure IsNot Nothing Then Throw New Exception(failure.ToString())
     End Sub
 
+    ''' <summary>Makes a file of 3000 bytes in the working folder.</summary>
+    Function Image(name As String) As String
+        Dim p = Path.Combine(Folder, name)
+        File.WriteAllBytes(p, Enumerable.Range(0, 3000).Select(Function(i) CByte(i Mod 251)).ToArray())
+        Return p
+    End Function
+
+    ''' <summary>Chooses a 100x150 picture in the Splash Image Maker.</summary>
+    Sub ChoosePicture()
+        Sh("ffmpeg -loglevel error -y -f lavfi -i testsrc=size=100x150 -frames:v 1 pic.bmp < /dev/null")
+        Form.OpenFileDialog5.FileName = Path.Combine(Folder, "pic.bmp")
+        Click(Form.ChooseBMP, "Open")
+    End Sub
+
+    ''' <summary>Backs the phone up with the Backup tab's options; returns the archive's listing once it ends in last.</summary>
+    Function Backup(ab As String, apkIndex As Integer, system As Boolean, last As String) As String
+        Form.ApknoApk.SelectedIndex = apkIndex
+        Form.IncSystem.Checked = system
+        Form.SaveFileDialog1.FileName = ab
+        Click(Form.AdbBackup, "OK", "Save")
+        WaitFor(Function() File.Exists(ab) AndAlso Sh("tar -tf ""$0""", ab).TrimEnd().EndsWith(last), "the backup")
+        Return Sh("tar -tf ""$0""", ab)
+    End Function
+
     ''' <summary>Closes Form1, as a user restarts the program; the next Form1 starts a new console.</summary>
     Sub Restart()
         Form.Close()
