@@ -5,17 +5,22 @@ Public Class JobTests
     <Fact>
     Sub Fastboot_flasher_erases_then_flashes_the_chosen_partition()
         Run(Sub()
-                Dim img = Image("rec.img")
-                Form.Recoveryimg.Checked = True
+                Dim img = Image("part.img")
+                Form.Bootimg.Checked = True
                 Form.erasefb.Checked = True
                 Form.OpenFileDialog1.FileName = img
                 Click(Form.Choose, "Open")
                 Assert.Equal("""" & img & """", Form.Label1.Text)
-                Click(Form.Flash)
-                Assert.Equal("Flashing...", Form.Flash.Text)
-                WaitFor(Function() Form.Flash.Text = "Flash", "the flash")
-                Assert.Contains("erasing 'recovery'", Form.Textbox1.Text)
-                Assert.Equal(File.ReadAllBytes(img), File.ReadAllBytes(Phone("/dev/block/recovery")))
+                For Each radio In {Form.Bootimg, Form.Recoveryimg, Form.Systemimg, Form.Dataimg, Form.Splashimg}
+                    radio.Checked = True
+                    Click(Form.Flash)
+                    Assert.Equal("Flashing...", Form.Flash.Text)
+                    WaitFor(Function() Form.Flash.Text = "Flash", "the flash")
+                    Assert.Contains("erasing '", Form.Textbox1.Text)
+                Next
+                For Each part In {"boot", "recovery", "system", "userdata", "splash"}
+                    Assert.Equal(File.ReadAllBytes(img), File.ReadAllBytes(Phone("/dev/block/" & part)))
+                Next
             End Sub)
     End Sub
 
