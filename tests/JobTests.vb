@@ -121,6 +121,7 @@ Public Class JobTests
                     Assert.Equal(New Drawing.Size(480, 800), shot.PictureBox1.Image.Size)
                     Assert.False(Application.OpenForms.OfType(Of Android_AIO_Flasher.loadingscreen).Any(Function(f) f.Visible))
                     shot.Close()
+                    WaitFor(Function() Not Application.OpenForms.OfType(Of Android_AIO_Flasher.screenForm).Any(), "the window closed")
                 Next
             End Sub)
     End Sub
