@@ -52,23 +52,25 @@ Public Class JobTests
         Run(Sub()
                 InstallFlashImage()
                 Assert.Equal("Done!", Form.Textbox1.Lines(0))
-                Assert.Equal("0755", Sh("stat -c %a%n ""$0"" | cut -c1-3", Phone("/system/bin/flash_image")).Trim().PadLeft(4, "0"c))
+                Assert.Equal("755", Sh("stat -c %a ""$0""", Phone("/system/bin/flash_image")).Trim())
             End Sub)
     End Sub
 
     <Fact>
-    Sub Adb_flasher_flashes_boot_through_flash_image()
+    Sub Adb_flasher_flashes_boot_recovery_and_splash_through_flash_image()
         Run(Sub()
                 InstallFlashImage()
-                Dim img = Image("boot.img")
+                Dim img = Image("live.img")
                 Form.bootadb.Checked = True
                 Form.OpenFileDialog2.FileName = img
                 Click(Form.Choose2, "Open")
-                Click(Form.Flash2, "OK")
-                WaitAnswered()
-                Assert.Equal("Successfully wrote boot Image", Form.Textbox1.Lines(0))
-                Assert.Equal(File.ReadAllBytes(img), File.ReadAllBytes(Phone("/dev/block/boot")))
-                WaitFor(Function() Form.Flash2.Text = "Flash", "the caption")
+                For Each target In {(Form.bootadb, "boot", {"OK"}), (Form.Recoveryadb, "recovery", {"OK"}), (Form.Splashadb, "splash", New String() {})}
+                    target.Item1.Checked = True
+                    Click(Form.Flash2, target.Item3)
+                    WaitFor(Function() File.ReadAllBytes(Phone("/dev/block/" & target.Item2)).SequenceEqual(File.ReadAllBytes(img)), target.Item2)
+                    WaitAnswered()
+                    WaitFor(Function() Form.Flash2.Text = "Flash", "the caption")
+                Next
             End Sub)
     End Sub
 

@@ -61,6 +61,7 @@ Public Module Ui
                          Answered.Clear()
                          Form.Textbox1.Text = ""
                          body()
+                         Assert.DoesNotContain(Answered, Function(a) a.StartsWith("unexpected"))
                      Catch ex As Exception
                          failure = ex
                      End Try
