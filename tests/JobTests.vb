@@ -78,9 +78,7 @@ Public Class JobTests
     Sub Boot_animation_is_pushed_into_system_media()
         Run(Sub()
                 Click(Form.BtnSysRW)
-                Dim zip = Image("anim.zip")
-                Form.OpenFileDialog3.FileName = zip
-                Click(Form.Choose3, "Open")
+                Dim zip = ChooseAnimation()
                 Click(Form.Flash3)
                 WaitFor(Function() Form.Flash3.Text = "Flash", "the push")
                 Assert.Equal(File.ReadAllBytes(zip), File.ReadAllBytes(Phone("/system/media/bootanimation.zip")))
@@ -213,13 +211,7 @@ Public Class JobTests
     <Fact>
     Sub Dd_dump_copies_the_partition_to_sdcard()
         Run(Sub()
-                Form.ddpathbox.Text = "/dev/block/recovery"
-                Form.outfilebox.Text = "rec"
-                Form.DumpCombo.SelectedIndex = 0
-                Click(Form.DDDump, "OK")
-                WaitFor(Function() Form.Textbox1.Text.Contains("records out"), "the dump")
-                Assert.Equal(File.ReadAllBytes(Phone("/dev/block/recovery")), File.ReadAllBytes(Phone("/sdcard/rec.img")))
-                Restart()
+                DdDump("recovery", "rec", 0)
             End Sub)
     End Sub
 

@@ -2,11 +2,6 @@ Imports System.IO
 
 ''' <summary>The console rules, the choices and the checks on a user's slip that the jobs rest on.</summary>
 Public Class RuleTests
-    Private Shared Sub ChooseAnimation()
-        Form.OpenFileDialog3.FileName = Image("anim.zip")
-        Click(Form.Choose3, "Open")
-    End Sub
-
     <Fact>
     Sub Console_rules_report_no_phone_no_root_and_read_only_system()
         Run(Sub()
@@ -15,14 +10,15 @@ Public Class RuleTests
                 WaitAnswered()
                 Assert.StartsWith("Error:Phone not found!", Form.Textbox1.Text)
 
-                Sh("""$0/stubs/makephone"" phone && rm phone/system/xbin/su", Root)
+                NewPhone()
+                File.Delete(Phone("/system/xbin/su"))
                 Form.Textbox1.Text = ""
                 Click(Form.BtnSysRW, "OK")
                 WaitAnswered()
                 WaitFor(Function() Form.Textbox1.Text.Contains("remount succeeded"), "the remount")
                 Assert.DoesNotContain("permission denied", Form.Textbox1.Text)
 
-                Sh("""$0/stubs/makephone"" phone", Root)
+                NewPhone()
                 ChooseAnimation()
                 Click(Form.Flash3, "OK")
                 WaitAnswered()
@@ -77,13 +73,7 @@ Public Class RuleTests
     <Fact>
     Sub Dd_dump_with_cat_copies_the_partition()
         Run(Sub()
-                Form.ddpathbox.Text = "/dev/block/boot"
-                Form.outfilebox.Text = "bootcat"
-                Form.DumpCombo.SelectedIndex = 1
-                Click(Form.DDDump, "OK")
-                WaitFor(Function() File.Exists(Phone("/sdcard/bootcat.img")) AndAlso New FileInfo(Phone("/sdcard/bootcat.img")).Length = 65536, "the dump")
-                Assert.Equal(File.ReadAllBytes(Phone("/dev/block/boot")), File.ReadAllBytes(Phone("/sdcard/bootcat.img")))
-                Restart()
+                DdDump("boot", "bootcat", 1)
             End Sub)
     End Sub
 

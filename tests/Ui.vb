@@ -55,7 +55,7 @@ Public Module Ui
         Dim done As New ManualResetEventSlim()
         Work.Add(Sub()
                      Try
-                         Sh("""$0/stubs/makephone"" phone", Root)
+                         NewPhone()
                          Form.Show()
                          Answers.Clear()
                          Answered.Clear()
@@ -69,6 +69,30 @@ Public Module Ui
                  End Sub)
         done.Wait()
         If failure IsNot Nothing Then Throw New Exception(failure.ToString())
+    End Sub
+
+    ''' <summary>Makes a new phone in the phone folder with the stubs' script.</summary>
+    Sub NewPhone()
+        Sh("""$0/stubs/makephone"" phone", Root)
+    End Sub
+
+    ''' <summary>Chooses a boot animation; returns its path.</summary>
+    Function ChooseAnimation() As String
+        Form.OpenFileDialog3.FileName = Image("anim.zip")
+        Click(Form.Choose3, "Open")
+        Return Form.OpenFileDialog3.FileName
+    End Function
+
+    ''' <summary>DD-dumps a partition to /sdcard/name.img with the method at index, checks the copy, and restarts, as its warning asks.</summary>
+    Sub DdDump(partition As String, name As String, index As Integer)
+        Form.ddpathbox.Text = "/dev/block/" & partition
+        Form.outfilebox.Text = name
+        Form.DumpCombo.SelectedIndex = index
+        Click(Form.DDDump, "OK")
+        Dim dump = Phone("/sdcard/" & name & ".img")
+        WaitFor(Function() File.Exists(dump) AndAlso New FileInfo(dump).Length = 65536, "the dump")
+        Assert.Equal(File.ReadAllBytes(Phone("/dev/block/" & partition)), File.ReadAllBytes(dump))
+        Restart()
     End Sub
 
     ''' <summary>Makes a file of 3000 bytes in the working folder.</summary>
