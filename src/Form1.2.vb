@@ -229,6 +229,7 @@ Partial Public Class Form1
         If Textbox1.Text.Contains("Online Nandroid Backup Completed") AndAlso Textbox1.Text.Contains("seconds!") Then
             ProgressBarDump.Value = (100)
             sync4 = ("OFF")
+            Textbox1.Text = ""
             MessageBox.Show("Nanroid Backup Complete! Saved in sdcard.")
             ProgressBarDump.Value = (0)
             ProgressBarDump.Visible = (False)

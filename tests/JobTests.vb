@@ -216,7 +216,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Sub Nandroid_backup_needs_yaffs2img_then_backs_up()
+    Sub Nandroid_backup_needs_yaffs2img_then_backs_up_and_its_box_does_not_come_back()
         Run(Sub()
                 Click(Form.Nandroid)
                 WaitFor(Function() Form.TextBox4.Text.Contains("mkyaffs2image not found"), "the error")
@@ -227,6 +227,9 @@ Public Class JobTests
                 Dim backup = Directory.GetDirectories(Phone("/sdcard/clockworkmod/backup")).Single()
                 Assert.Equal({"boot.img", "data.img", "nandroid.md5", "recovery.img", "system.img"}, Directory.GetFiles(backup).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f, StringComparer.Ordinal))
                 Assert.Contains("notes.xml", Sh("tar -tf ""$0""", Path.Combine(backup, "data.img")))
+                ' The next job's console lines must not bring the completion box back.
+                Click(Form.Button2)
+                WaitFor(Function() Form.TextBox3.Text.Contains("Installed."), "the RomDump install")
             End Sub)
     End Sub
 
