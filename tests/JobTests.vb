@@ -152,12 +152,7 @@ Public Class JobTests
     <Fact>
     Sub Splash_convert_writes_custom_splash_img()
         Run(Sub()
-                File.Delete("tools/Custom_splash.img")
-                ChoosePicture()
-                Form.ResBox.SelectedIndex = 0
-                Form.BoxffORnb.SelectedIndex = 0
-                Click(Form.ConvertBMP)
-                WaitFor(Function() Form.ConvertBMP.Text = "Convert", "the conversion")
+                ConvertSplash(0, 0)
                 Assert.Contains("All Done!", Form.TextBox2.Text)
                 Assert.Equal(240 * 320 * 2, New FileInfo("tools/Custom_splash.img").Length)
             End Sub)

@@ -80,12 +80,7 @@ Public Class RuleTests
     <Fact>
     Sub Splash_convert_with_ffmpeg_writes_rgb565_at_the_chosen_size()
         Run(Sub()
-                File.Delete("tools/Custom_splash.img")
-                ChoosePicture()
-                Form.ResBox.SelectedIndex = 1
-                Form.BoxffORnb.SelectedIndex = 1
-                Click(Form.ConvertBMP)
-                WaitFor(Function() Form.ConvertBMP.Text = "Convert", "the conversion")
+                ConvertSplash(1, 1)
                 Assert.Equal(320 * 240 * 2, New FileInfo("tools/Custom_splash.img").Length)
                 Assert.False(File.Exists("tools/Custom.bmp"))
             End Sub)

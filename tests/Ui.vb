@@ -102,11 +102,16 @@ Public Module Ui
         Return p
     End Function
 
-    ''' <summary>Chooses a 100x150 picture in the Splash Image Maker.</summary>
-    Sub ChoosePicture()
+    ''' <summary>Converts a 100x150 picture in the Splash Image Maker at the resolution and with the converter chosen by index.</summary>
+    Sub ConvertSplash(resolution As Integer, converter As Integer)
+        File.Delete("tools/Custom_splash.img")
         Sh("ffmpeg -loglevel error -y -f lavfi -i testsrc=size=100x150 -frames:v 1 pic.bmp < /dev/null")
         Form.OpenFileDialog5.FileName = Path.Combine(Folder, "pic.bmp")
         Click(Form.ChooseBMP, "Open")
+        Form.ResBox.SelectedIndex = resolution
+        Form.BoxffORnb.SelectedIndex = converter
+        Click(Form.ConvertBMP)
+        WaitFor(Function() Form.ConvertBMP.Text = "Convert", "the conversion")
     End Sub
 
     ''' <summary>Backs the phone up with the Backup tab's options; returns the archive's listing once it ends in last.</summary>
