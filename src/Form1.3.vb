@@ -46,6 +46,7 @@ Partial Public Class Form1
             ' bare name without spaces: "boot" gives /sdcard/boot.img.
             SW.WriteLine("dd if=" & ddpath & " of=/sdcard/" & outfilename & ".img  bs=4096" & vbCrLf)
             SW.WriteLine("exit" & vbCrLf)
+            SW.WriteLine("exit" & vbCrLf)
 
         Else
             ' ------------ step 1 ------------
@@ -54,20 +55,6 @@ Partial Public Class Form1
             SW.WriteLine("su" & vbCrLf)
             SW.WriteLine("cat " & ddpath & " > /sdcard/" & outfilename & ".img" & vbCrLf)
             SW.WriteLine("exit" & vbCrLf)
-        End If
-        If DumpCombo.SelectedIndex = 0 Then
-
-            ' ------------ step 1 ------------
-            SW.WriteLine("adb shell" & vbCrLf)
-            SW.WriteLine("su" & vbCrLf)
-            SW.WriteLine("dd if=" & ddpath & " of=/sdcard/" & outfilename & ".img  bs=4096" & vbCrLf)
-            SW.WriteLine("exit" & vbCrLf)
-
-        Else
-            ' ------------ step 1 ------------
-            SW.WriteLine("adb shell" & vbCrLf)
-            SW.WriteLine("su" & vbCrLf)
-            SW.WriteLine("cat " & ddpath & " > /sdcard/" & outfilename & ".img" & vbCrLf)
             SW.WriteLine("exit" & vbCrLf)
         End If
     End Sub

@@ -83,7 +83,7 @@ Public Module Ui
         Return Form.OpenFileDialog3.FileName
     End Function
 
-    ''' <summary>DD-dumps a partition to /sdcard/name.img with the method at index, checks the copy, and restarts, as its warning asks.</summary>
+    ''' <summary>DD-dumps a partition to /sdcard/name.img with the method at index; checks the copy, that it was sent once and that the console takes the next command.</summary>
     Sub DdDump(partition As String, name As String, index As Integer)
         Form.ddpathbox.Text = "/dev/block/" & partition
         Form.outfilebox.Text = name
@@ -92,7 +92,9 @@ Public Module Ui
         Dim dump = Phone("/sdcard/" & name & ".img")
         WaitFor(Function() File.Exists(dump) AndAlso New FileInfo(dump).Length = 65536, "the dump")
         Assert.Equal(File.ReadAllBytes(Phone("/dev/block/" & partition)), File.ReadAllBytes(dump))
-        Restart()
+        Click(Form.mtdinfo)
+        WaitFor(Function() Form.Textbox1.Text.Contains("""radio"""), "the console back")
+        Assert.Single(Form.Textbox1.Lines.Where(Function(l) l.Contains("/sdcard/" & name & ".img")))
     End Sub
 
     ''' <summary>Makes a file of 3000 bytes in the working folder.</summary>
@@ -123,11 +125,6 @@ Public Module Ui
         WaitFor(Function() File.Exists(ab) AndAlso Sh("tar -tf ""$0""", ab).TrimEnd().EndsWith(last), "the backup")
         Return Sh("tar -tf ""$0""", ab)
     End Function
-
-    ''' <summary>Closes Form1, as a user restarts the program; the next Form1 starts a new console.</summary>
-    Sub Restart()
-        Form.Close()
-    End Sub
 
     ''' <summary>Waits until every box named to Click has been answered.</summary>
     Sub WaitAnswered()
