@@ -654,8 +654,11 @@ Partial Public Class Form1
     Private Sub ConvertBMP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConvertBMP.Click
         Dim default_width, default_height As Integer
 
-        ' With no selection (or an index outside 0 to 7), both sizes stay 0, and the Bitmap
-        ' constructor rejects a zero width or height.
+        ' With no selection, both sizes would stay 0, which the Bitmap constructor rejects.
+        If ResBox.SelectedIndex = -1 Then
+            MessageBox.Show("Error:No resolution selected.")
+            Exit Sub
+        End If
         If ResBox.SelectedIndex = 0 Then
             default_width = 240
             default_height = 320

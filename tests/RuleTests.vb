@@ -128,6 +128,10 @@ Public Class RuleTests
                 Click(Form.DDDump, "OK", "OK")
                 WaitAnswered()
 
+                ConvertSplash(-1, 0, "OK")
+                WaitAnswered()
+                Assert.False(File.Exists("tools/Custom_splash.img"))
+
                 File.Move("tools/ffmpeg.exe", "ffmpeg.exe")
                 Try
                     Click(Form.screenshot, "OK")

@@ -104,15 +104,15 @@ Public Module Ui
         Return p
     End Function
 
-    ''' <summary>Converts a 100x150 picture in the Splash Image Maker at the resolution and with the converter chosen by index.</summary>
-    Sub ConvertSplash(resolution As Integer, converter As Integer)
+    ''' <summary>Converts a 100x150 picture in the Splash Image Maker at the resolution and with the converter chosen by index, answering its boxes.</summary>
+    Sub ConvertSplash(resolution As Integer, converter As Integer, ParamArray answers() As String)
         File.Delete("tools/Custom_splash.img")
         Sh("ffmpeg -loglevel error -y -f lavfi -i testsrc=size=100x150 -frames:v 1 pic.bmp < /dev/null")
         Form.OpenFileDialog5.FileName = Path.Combine(Folder, "pic.bmp")
         Click(Form.ChooseBMP, "Open")
         Form.ResBox.SelectedIndex = resolution
         Form.BoxffORnb.SelectedIndex = converter
-        Click(Form.ConvertBMP)
+        Click(Form.ConvertBMP, answers)
         WaitFor(Function() Form.ConvertBMP.Text = "Convert", "the conversion")
     End Sub
 
