@@ -24,7 +24,7 @@ Partial Public Class Form1
             ProgressBarsplash.Visible = (False)
             loadingscreen.Close()
             MessageBox.Show("Error: Device not found!")
-            If TextBox2.Text.Contains("Pushing Custom_splash to sdcard...") Then
+            If FlashSplash.Text = ("Flashing...") Then
                 TextBox2.Text = "Error:Device not found!"
                 ProgressBarsplash.Visible = (False)
                 FlashSplash.Text = ("Flash the Spla$h")
@@ -299,6 +299,7 @@ Partial Public Class Form1
         ' transfer summary for the push.
         If TextBox4.Text.Contains("Installing Yaffs2Img Binary... Please wait.....") AndAlso Textbox1.Text.Contains("bytes in") Then
             TextBox4.Text &= ("Installed.Now you can perform Nandroid Backup.")
+            Textbox1.Text = ""
             dumplogging = "false"
         End If
 
@@ -613,7 +614,7 @@ Partial Public Class Form1
 
         If ResBox.Text = ("320x480 (HVGA)") Then
             PictureBox2.Width = ("240")
-            PictureBox2.Height = ("320")
+            PictureBox2.Height = ("360")
         End If
 
         If ResBox.Text = ("480x800 (WVGA)") Then
