@@ -337,21 +337,18 @@ Partial Public Class Form1
     Private Sub Flash2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Flash2.Click
         Flash2.Text = "Flashing..."
         Textbox1.Text = ""
-        Dim extra1, extra3, extra4 As String
+        Dim tempfile As String
 
         ' filetype2 names both the temp file and the partition. For example, "recovery" gives push
         ' to /sdcard/temp/recovery.img, then flash_image recovery /sdcard/temp/recovery.img.
-        extra1 = " /sdcard/temp/" & filetype2 & ".img"
-        SW.WriteLine("adb push " & file2 & extra1 & vbNewLine)
-        extra4 = "adb shell"
+        tempfile = " /sdcard/temp/" & filetype2 & ".img"
+        SW.WriteLine("adb push " & file2 & tempfile & vbNewLine)
         ' From here on, lines go to the device shell and then to the su root shell, not to the
         ' Windows console.
-        SW.WriteLine(extra4 & vbNewLine)
+        SW.WriteLine("adb shell" & vbNewLine)
         SW.WriteLine("su" & vbNewLine)
-        extra3 = "#!/system/bin/sh"
-        SW.WriteLine(extra3 & vbNewLine)
-        command2 = "flash_image " & filetype2 & extra1
-        SW.WriteLine(command2 & vbNewLine)
+        SW.WriteLine("#!/system/bin/sh" & vbNewLine)
+        SW.WriteLine("flash_image " & filetype2 & tempfile & vbNewLine)
         SW.WriteLine("exit" & vbNewLine)
         SW.WriteLine("exit" & vbNewLine)
     End Sub
@@ -402,15 +399,9 @@ Partial Public Class Form1
         Textbox1.Text = ""
         ' filetype names the partition for both commands, so an erase wipes the one then flashed.
         If erasecmd <> "" Then
-            command3 = erasecmd & filetype
-            SW.WriteLine(command3 & vbNewLine)
+            SW.WriteLine(erasecmd & filetype & vbNewLine)
         End If
-        command0 = "fastboot flash " & filetype & " " & file1
-        SW.WriteLine(command0 & vbNewLine)
-    End Sub
-
-    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click
-
+        SW.WriteLine("fastboot flash " & filetype & " " & file1 & vbNewLine)
     End Sub
 
     Private Sub Choose3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Choose3.Click
@@ -564,10 +555,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Unrooter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Unrooter.Click
-        Dim myOtherInt As MsgBoxResult
-        myOtherInt = MsgBox("It will unroot your Device. You won't be able to use any superuser command. Basically it uninstalls superuser and su binary.Do you want to continue?", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, "Warning:Unrooting Device")
+        Dim answer As MsgBoxResult
+        answer = MsgBox("It will unroot your Device. You won't be able to use any superuser command. Basically it uninstalls superuser and su binary.Do you want to continue?", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, "Warning:Unrooting Device")
         ' Only an explicit Yes removes su. Any other answer leaves the device untouched.
-        If myOtherInt = MsgBoxResult.Yes Then
+        If answer = MsgBoxResult.Yes Then
             SW.WriteLine("adb shell su -c " & Chr(34) & "busybox mount -o remount,rw /system" & Chr(34) & vbNewLine)
             SW.WriteLine("adb remount" & vbNewLine)
             SW.WriteLine("adb shell rm /system/app/Superuser.apk" & vbNewLine)
@@ -753,8 +744,7 @@ Partial Public Class Form1
             Textbox1.Text = ""
             ' Fastboot path: the phone must already be in bootloader mode. No push or root shell
             ' is involved.
-            command1 = "fastboot flash splash Custom_splash.img"
-            SW.WriteLine(command1 & vbNewLine)
+            SW.WriteLine("fastboot flash splash Custom_splash.img" & vbNewLine)
         Else
             MessageBox.Show("Please connect your Android in USB debugging and press OK to continue.")
             ProgressBarsplash.Visible = True
@@ -763,18 +753,15 @@ Partial Public Class Form1
             ' so it must match that handler.
             TextBox2.Text = ("Pushing Custom_splash to sdcard...")
             ProgressBarsplash.Value = (20)
-            Dim extra1, extra3, extra4 As String
-            extra1 = " /sdcard/temp/splash.img"
-            SW.WriteLine("adb push Custom_splash.img " & extra1 & vbNewLine)
-            extra4 = "adb shell"
-            SW.WriteLine(extra4 & vbNewLine)
+            Dim tempfile As String
+            tempfile = " /sdcard/temp/splash.img"
+            SW.WriteLine("adb push Custom_splash.img " & tempfile & vbNewLine)
+            SW.WriteLine("adb shell" & vbNewLine)
             SW.WriteLine("su" & vbNewLine)
-            extra3 = "#!/system/bin/sh"
-            SW.WriteLine(extra3 & vbNewLine)
+            SW.WriteLine("#!/system/bin/sh" & vbNewLine)
             ' Writes to the splash partition from the pushed temp file. The two exits that follow
             ' close su and then adb shell.
-            command2 = "flash_image splash " & extra1
-            SW.WriteLine(command2 & vbNewLine)
+            SW.WriteLine("flash_image splash " & tempfile & vbNewLine)
             SW.WriteLine("exit" & vbNewLine)
             SW.WriteLine("exit" & vbNewLine)
         End If
@@ -791,8 +778,7 @@ Partial Public Class Form1
             ' tools\build.prop.
             SW.WriteLine("adb pull /system/build.prop build.prop" & vbNewLine)
         Else
-            Dim i = OpenFileDialog6.ShowDialog
-            If i = System.Windows.Forms.DialogResult.OK Then
+            If OpenFileDialog6.ShowDialog() = DialogResult.OK Then
                 BuildLog.Text = ("Importing...") & vbNewLine
                 SW.WriteLine("copy /Y " & Chr(34) & OpenFileDialog6.FileName & Chr(34) & " build.prop" & vbNewLine)
             End If

@@ -94,10 +94,6 @@ Partial Public Class Form1
     ''' Nothing as "", but calling an instance method such as Trim or Length on one before
     ''' assignment throws NullReferenceException.
     ''' </summary>
-    Dim command0 As String
-    Dim command1 As String
-    Dim command2 As String
-    Dim command3 As String
     Dim file1 As String
     Dim file2 As String
     Dim file3 As String
