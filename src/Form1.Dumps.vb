@@ -35,7 +35,6 @@ Partial Public Class Form1
             Exit Sub
         ElseIf DumpCombo.SelectedIndex = 0 Then
 
-            ' ------------ step 1 ------------
             TextBox3.Text = "Log is running on main window in output console."
             ' These lines must stay in order: the shell opens first, and su has to come before the
             ' copy because reading a raw partition needs root.
@@ -49,7 +48,6 @@ Partial Public Class Form1
             SW.WriteLine("exit" & vbCrLf)
 
         Else
-            ' ------------ step 1 ------------
             TextBox3.Text = "Log is running on main window in output console."
             SW.WriteLine("adb shell" & vbCrLf)
             SW.WriteLine("su" & vbCrLf)
