@@ -599,45 +599,45 @@ Partial Public Class Form1
         ' The preview is roughly half the real resolution with the same aspect ratio. For example,
         ' 480x854 becomes 240x427, and 800x1280 (index 7) becomes 270x432.
         If ResBox.Text = ("240x320 (QVGA)") Then
-            PictureBox2.Width = ("240")
-            PictureBox2.Height = ("320")
+            PictureBox2.Width = (240)
+            PictureBox2.Height = (320)
         End If
 
         If ResBox.Text = ("320x480 (HVGA)") Then
-            PictureBox2.Width = ("240")
-            PictureBox2.Height = ("360")
+            PictureBox2.Width = (240)
+            PictureBox2.Height = (360)
         End If
 
         If ResBox.Text = ("480x800 (WVGA)") Then
-            PictureBox2.Width = ("240")
-            PictureBox2.Height = ("400")
+            PictureBox2.Width = (240)
+            PictureBox2.Height = (400)
         End If
 
         If ResBox.Text = ("480x854 (FWVGA)") Then
-            PictureBox2.Width = ("240")
-            PictureBox2.Height = ("427")
+            PictureBox2.Width = (240)
+            PictureBox2.Height = (427)
         End If
 
         If ResBox.Text = ("540x960 (qHD)") Then
-            PictureBox2.Width = ("270")
-            PictureBox2.Height = ("480")
+            PictureBox2.Width = (270)
+            PictureBox2.Height = (480)
         End If
 
         If ResBox.SelectedIndex = 6 Then
-            PictureBox2.Width = ("270")
-            PictureBox2.Height = ("480")
+            PictureBox2.Width = (270)
+            PictureBox2.Height = (480)
         End If
 
         If ResBox.SelectedIndex = 7 Then
-            PictureBox2.Width = ("270")
-            PictureBox2.Height = ("432")
+            PictureBox2.Width = (270)
+            PictureBox2.Height = (432)
         End If
 
         ' Index 1 is the landscape 320x240 entry, previewed at 240x180 (4:3). This runs last, so
         ' it overrides any earlier match.
         If ResBox.SelectedIndex = 1 Then
-            PictureBox2.Width = ("240")
-            PictureBox2.Height = ("180")
+            PictureBox2.Width = (240)
+            PictureBox2.Height = (180)
         End If
 
     End Sub
